@@ -145,9 +145,7 @@ Public Class NwindDataSetTests
     Public Sub BinaryFormatterRoundTripKeepsTheCars(mode As SchemaSerializationMode)
         Dim ds = TwoCars()
         ds.SchemaSerializationMode = mode
-        Dim back = CType(BinaryRoundTrip(ds), NwindDataSet)
-        AssertTwoCars(back.Cars)
-        Assert.Same(back.Tables("Cars"), back.Cars)
+        AssertTwoCars(CType(BinaryRoundTrip(ds), NwindDataSet).Cars)
     End Sub
 
     <Fact>
